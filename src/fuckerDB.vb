@@ -1,0 +1,19 @@
+Imports System.Data
+Imports MySql.Data.MySqlClient
+
+Module fuckerDB
+    Private ConnectionStringer As String = "server=localhost; port=3306; user id=root; password=; database=rental_system;"
+    Public dbConnection As New MySqlConnection(ConnectionStringer)
+
+    Public DataReader As MySqlDataReader
+    Public Commander As MySqlCommand
+
+    Public Sub OpenConnection()
+        If dbConnection.State = ConnectionState.Open Then
+            '//do nothing
+        Else
+            dbConnection.Open()
+        End If
+    End Sub
+
+End Module
