@@ -1,0 +1,7 @@
+Public Class frmLOGIN
+    Public strLogin As String = ""
+
+    Private Sub btnLOGIN_Click(sender As Object, e As EventArgs) Handles btnLOGIN.Click
+        Call LoginUps(strLogin)
+    End Sub
+End Class
