@@ -1,0 +1,30 @@
+Public Class StartTests
+    Inherits WindowTest
+
+    <Test>
+    Public Sub StartShowsTheMainWindowInTheProgramsCulture()
+        Dim shown As New List(Of String)
+        Dim timer As New Timer() With {.Interval = 100}
+        AddHandler timer.Tick,
+            Sub()
+                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                    shown.Add(f.Name)
+                    f.Close()
+                Next
+            End Sub
+        timer.Start()
+        VRS.My.MyProject.Application.Run({})
+        timer.Dispose()
+        Assert.That(shown, [Is].EqualTo({"frmMAIN"}))
+        Assert.That(New Date(2017, 9, 12).ToShortDateString(), [Is].EqualTo("September 12, 2017"))
+    End Sub
+
+    <Test>
+    Public Sub MainWindowOpensLogInSignUpAndAdmin()
+        Forms.frmMAIN.Show()
+        Click(Forms.frmMAIN.btnLOGIN)
+        Click(Forms.frmMAIN.btnSIGNUP)
+        Click(Forms.frmMAIN.btnADMIN)
+        Assert.That(Forms.frmLOGIN.Visible And Forms.frmSIGNUP.Visible And Forms.frmADMIN.Visible)
+    End Sub
+End Class
