@@ -188,13 +188,13 @@ Partial Class frmUPDATESTOCK
         '
         'ColumnHeader8
         '
-        Me.ColumnHeader8.Text = "Date Released"
+        Me.ColumnHeader8.Text = "Date Expiration"
         Me.ColumnHeader8.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Me.ColumnHeader8.Width = 100
         '
         'ColumnHeader9
         '
-        Me.ColumnHeader9.Text = "Date Expiration"
+        Me.ColumnHeader9.Text = "Date Released"
         Me.ColumnHeader9.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Me.ColumnHeader9.Width = 100
         '
