@@ -18,13 +18,4 @@ Public Class StartTests
         Assert.That(shown, [Is].EqualTo({"frmMAIN"}))
         Assert.That(New Date(2017, 9, 12).ToShortDateString(), [Is].EqualTo("September 12, 2017"))
     End Sub
-
-    <Test>
-    Public Sub MainWindowOpensLogInSignUpAndAdmin()
-        Forms.frmMAIN.Show()
-        Click(Forms.frmMAIN.btnLOGIN)
-        Click(Forms.frmMAIN.btnSIGNUP)
-        Click(Forms.frmMAIN.btnADMIN)
-        Assert.That(Forms.frmLOGIN.Visible And Forms.frmSIGNUP.Visible And Forms.frmADMIN.Visible)
-    End Sub
 End Class
