@@ -1,12 +1,9 @@
 #!/usr/bin/env bash
-# README's test command: installs what is missing (Debian's mono-complete, xvfb, mariadb-server), sets up
-# the database, builds the program with its tests, and runs them under Xvfb.
+# README's test command: installs what is missing (install.sh: Mono, Xvfb), starts and sets up the database
+# (db/setup.sh), builds the program with its tests, and runs them under Xvfb.
 set -eo pipefail
 cd "$(dirname "$0")/.."
-if ! dpkg -s mono-complete xvfb xauth mariadb-server >/dev/null 2>&1; then
-  apt-get update -qq
-  DEBIAN_FRONTEND=noninteractive apt-get install -y -qq mono-complete xvfb xauth mariadb-server >/dev/null
-fi
+bash install.sh
 bash db/setup.sh
 dotnet build tests/VRS.Tests.vbproj -nologo -v q
 packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')
