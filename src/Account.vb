@@ -22,8 +22,8 @@ Module Account
         End If
         Dim con As New MySqlConnection("Server = localhost; User Id = root; Password =; Database = rental_system")
 
-        con.Open()
         Try
+            con.Open()
 
             sql = "INSERT INTO customer_acc(firstname, lastname, username, password, email, address,contact_number,city) VALUES(@firstname, @lastname, @username, @password, @email, @address, @contact_number, @city)"
             cmd.CommandText = sql
@@ -70,6 +70,7 @@ Module Account
             conn = New MySqlConnection(var_con)
             conn.Open()
             sql = "select * from customer_acc where Username = @username And Password = @password;"
+            conn.Close()
             conn = New MySqlConnection(var_con)
             conn.Open()
             cmd = New MySqlCommand(sql, conn)
@@ -92,6 +93,7 @@ Module Account
             conn.Close()
         Catch ex As Exception
             MsgBox("error", vbOKOnly)
+            conn.Close()
         End Try
     End Sub
 
@@ -117,6 +119,7 @@ Module Account
             conn = New MySqlConnection(var_con)
             conn.Open()
             sql = "select * from admin_acc where Username = @username And Password = @password;"
+            conn.Close()
             conn = New MySqlConnection(var_con)
             conn.Open()
             cmd = New MySqlCommand(sql, conn)
@@ -139,6 +142,7 @@ Module Account
             conn.Close()
         Catch ex As Exception
             MsgBox("error", vbOKOnly)
+            conn.Close()
         End Try
     End Sub
     '**********DISPLAY CUSTOMER READ DATABASE*****************************'

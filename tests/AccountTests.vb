@@ -98,6 +98,19 @@ Public Class AccountTests
         Assert.That(Application.OpenForms.OfType(Of VRS.frmADMIN).Any(), [Is].False)
     End Sub
 
+    <Test>
+    Public Sub LogInsGiveTheirConnectionsBack()
+        LogIn("nope")
+        AdminLogIn("secret")
+        Dim connections = Function() CInt(Rows("SELECT COUNT(*) FROM information_schema.PROCESSLIST")(0)(0))
+        Dim before = connections()
+        For i As Integer = 1 To 3
+            Answer(Sub() Click(Forms.frmLOGIN.btnLOGIN))
+            Answer(Sub() Click(Forms.frmADMIN.btnLOGIN))
+        Next
+        Assert.That(connections(), [Is].LessThanOrEqualTo(before))
+    End Sub
+
     Private Function OpenCustomerList() As VRS.frmCUSTOMERLIST
         Forms.frmADMIN.Show()
         Click(Forms.frmADMIN.btnCUSTOMERS)
