@@ -149,15 +149,17 @@ Module Inventory
         ' With nothing selected the form's fields are left unchanged.
         If frmUPDATESTOCK.ListView1.SelectedItems.Count = 0 Then Exit Sub
         frmUPDATESTOCK.txtID.Text = frmUPDATESTOCK.ListView1.SelectedItems.Item(0).Text
-        frmUPDATESTOCK.txtTITLE.Text = frmUPDATESTOCK.ListView1.FocusedItem.SubItems(1).Text
-        frmUPDATESTOCK.cmbGENRE.Text = frmUPDATESTOCK.ListView1.FocusedItem.SubItems(2).Text
-        frmUPDATESTOCK.txtACTORS.Text = frmUPDATESTOCK.ListView1.FocusedItem.SubItems(3).Text
-        frmUPDATESTOCK.txtDIRECTOR.Text = frmUPDATESTOCK.ListView1.FocusedItem.SubItems(4).Text
-        frmUPDATESTOCK.cmbRATING.Text = frmUPDATESTOCK.ListView1.FocusedItem.SubItems(5).Text
-        frmUPDATESTOCK.txtQUANTITY.Text = frmUPDATESTOCK.ListView1.FocusedItem.SubItems(6).Text
-        ' Index 9 is Price in the SELECT order of InventList_1, and the dates at 7 and 8 are not
-        ' copied back.
-        frmUPDATESTOCK.txtPrice.Text = frmUPDATESTOCK.ListView1.FocusedItem.SubItems(9).Text
+        frmUPDATESTOCK.txtTITLE.Text = frmUPDATESTOCK.ListView1.SelectedItems.Item(0).SubItems(1).Text
+        frmUPDATESTOCK.cmbGENRE.Text = frmUPDATESTOCK.ListView1.SelectedItems.Item(0).SubItems(2).Text
+        frmUPDATESTOCK.txtACTORS.Text = frmUPDATESTOCK.ListView1.SelectedItems.Item(0).SubItems(3).Text
+        frmUPDATESTOCK.txtDIRECTOR.Text = frmUPDATESTOCK.ListView1.SelectedItems.Item(0).SubItems(4).Text
+        frmUPDATESTOCK.cmbRATING.Text = frmUPDATESTOCK.ListView1.SelectedItems.Item(0).SubItems(5).Text
+        frmUPDATESTOCK.txtQUANTITY.Text = frmUPDATESTOCK.ListView1.SelectedItems.Item(0).SubItems(6).Text
+        ' In the SELECT order of InventList_1, 7 and 8 are the expiry and release dates (shown in
+        ' the invariant culture's short date form) and 9 is Price.
+        frmUPDATESTOCK.dtpEXPIRATION.Value = Date.Parse(frmUPDATESTOCK.ListView1.SelectedItems.Item(0).SubItems(7).Text, Globalization.CultureInfo.InvariantCulture)
+        frmUPDATESTOCK.dtpRELEASED.Value = Date.Parse(frmUPDATESTOCK.ListView1.SelectedItems.Item(0).SubItems(8).Text, Globalization.CultureInfo.InvariantCulture)
+        frmUPDATESTOCK.txtPrice.Text = frmUPDATESTOCK.ListView1.SelectedItems.Item(0).SubItems(9).Text
 
     End Sub
 
@@ -171,10 +173,9 @@ Module Inventory
         Dim conn = New MySqlConnection("Server = localhost; User Id = root; Password =; Database = rental_system")
         conn.Open()
         Try
-            ' Quantity is added to the current stock, not written over it. SelectDataList fills
-            ' txtQUANTITY with the current qty, so saving a movie with 5 in stock and the box left
-            ' at 5 gives 10.
-            sql = "UPDATE  inventory set movie_id = @id,movie_title = @title , movie_type= @genre, movie_actors = @actors, movie_director= @director, movie_rate= @rating, qty = qty + @qty,Date_expired = @expired,Date_Released = @released,Price = @price  where movie_id = @id "
+            ' Quantity is written over the stock, as every other field is. SelectDataList fills
+            ' txtQUANTITY with the current qty, so saving with the box left at 5 keeps 5.
+            sql = "UPDATE  inventory set movie_id = @id,movie_title = @title , movie_type= @genre, movie_actors = @actors, movie_director= @director, movie_rate= @rating, qty = @qty,Date_expired = @expired,Date_Released = @released,Price = @price  where movie_id = @id "
             cmd.Parameters.Clear()
             cmd.Parameters.AddWithValue("@id", frmUPDATESTOCK.txtID.Text)
             cmd.Parameters.AddWithValue("@title", frmUPDATESTOCK.txtTITLE.Text)
@@ -182,8 +183,8 @@ Module Inventory
             cmd.Parameters.AddWithValue("@actors", frmUPDATESTOCK.txtACTORS.Text)
             cmd.Parameters.AddWithValue("@director", frmUPDATESTOCK.txtDIRECTOR.Text)
             cmd.Parameters.AddWithValue("@rating", frmUPDATESTOCK.cmbRATING.Text)
-            ' Val keeps only the leading number. "3 copies" adds 3, and text with no leading
-            ' digits adds 0.
+            ' Val keeps only the leading number. "3 copies" writes 3, and text with no leading
+            ' digits writes 0.
             cmd.Parameters.AddWithValue("@qty", Val(frmUPDATESTOCK.txtQUANTITY.Text))
             cmd.Parameters.AddWithValue("@expired", frmUPDATESTOCK.dtpEXPIRATION.Text)
             cmd.Parameters.AddWithValue("@released", frmUPDATESTOCK.dtpRELEASED.Text)
@@ -241,7 +242,7 @@ Module Inventory
 
     ''' <summary>
     ''' Records one rental line, then takes its quantity off the stock. The two statements run
-    ''' separately, so a failed insert still shows its message and then goes on to the stock update.
+    ''' separately; a failed insert shows its message and leaves the stock as it is.
     ''' </summary>
     Public Sub less_records(ByVal Inventorylist_1 As String)
         Dim conn = New MySqlConnection("Server = localhost; User Id = root; Password =; Database = rental_system; Convert Zero Datetime = True; Allow Zero Datetime = True;")
@@ -261,9 +262,10 @@ Module Inventory
         Catch ex As Exception
             MsgBox("Unable to save record!", MsgBoxStyle.Critical, "System Message")
             conn.Close()
+            Exit Sub
         End Try
 
-        ' Both paths of the first block close the connection, so it has to be opened again here.
+        ' The first block closes the connection, so it has to be opened again here.
         conn.Open()
         Try
             sql = "UPDATE  inventory set qty = qty - @qty where movie_id = @id "
@@ -332,12 +334,10 @@ Module Inventory
             cmd.Parameters.AddWithValue("@change", frmPAY.lblChange.Text)
             cmd.CommandText = sql
             cmd.Connection = conn
-            ' Errors here close the connection without any message, so a failed payment record
-            ' goes unreported.
             cmd.ExecuteNonQuery()
             conn.Close()
         Catch ex As Exception
-
+            MsgBox("Unable to save record!", MsgBoxStyle.Critical, "System Message")
             conn.Close()
             Exit Sub
         End Try
@@ -421,22 +421,18 @@ Module Inventory
         conn.Open()
 
         Try
-            ' LIKE treats % and _ typed into TextBox1 as wildcards, so one entry can match more
-            ' than one customer_id.
-            sql = "DELETE FROM  customer_acc  Where customer_id like @id"
+            sql = "DELETE FROM  customer_acc  Where customer_id = @id"
             cmd.Parameters.Clear()
             cmd.Parameters.AddWithValue("@id", frmDELETE.TextBox1.Text)
 
             cmd.CommandText = sql
             cmd.Connection = conn
-            ' The affected row count is not checked, so "sucess" also shows when nothing matched.
-            ' Errors close the connection without a message.
-            cmd.ExecuteNonQuery()
+            Dim deleted = cmd.ExecuteNonQuery()
             conn.Close()
-            MsgBox("sucess")
+            If deleted = 0 Then MsgBox("No record found!", MsgBoxStyle.Exclamation, "System Message") Else MsgBox("sucess")
 
         Catch ex As Exception
-
+            MsgBox("Unable to delete record!", MsgBoxStyle.Critical, "System Message")
             conn.Close()
             Exit Sub
         End Try

@@ -270,7 +270,7 @@ Partial Class frmUPDATESTOCK
         Me.cmbRATING.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cmbRATING.ForeColor = System.Drawing.Color.White
         Me.cmbRATING.FormattingEnabled = True
-        Me.cmbRATING.Items.AddRange(New Object() {"Horror ", "Romance", "Comedy"})
+        Me.cmbRATING.Items.AddRange(New Object() {"G", "PG", "R-13", "R-16", "R-18"})
         Me.cmbRATING.Location = New System.Drawing.Point(434, 136)
         Me.cmbRATING.Name = "cmbRATING"
         Me.cmbRATING.Size = New System.Drawing.Size(372, 24)

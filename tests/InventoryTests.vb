@@ -47,7 +47,7 @@ Public Class InventoryTests
         f.cmbGENRE.Text = "Comedy"
         f.txtACTORS.Text = "Vic Sotto"
         f.txtDIRECTOR.Text = "Jose Javier"
-        f.cmbRATING.Text = "Romance"
+        f.cmbRATING.SelectedItem = "PG"
         f.txtQUANTITY.Text = quantity
         f.txtPrice.Text = "45"
         f.DateTimePicker1.Value = New Date(2020, 1, 15)
@@ -60,7 +60,7 @@ Public Class InventoryTests
         Dim f = OpenAddStock("4")
         Assert.That(Answer(Sub() Click(f.btnSAVE)), [Is].EqualTo({"Record has been saved!"}))
         Dim saved = Rows("SELECT movie_type, movie_actors, movie_director, movie_rate, qty, Date_Released, Date_expired, Price FROM inventory WHERE movie_title = @0", tag & "New")
-        Assert.That(saved.Single(), [Is].EqualTo(New Object() {"Comedy", "Vic Sotto", "Jose Javier", "Romance", 4, New Date(2020, 1, 15), New Date(2021, 6, 30), 45D}))
+        Assert.That(saved.Single(), [Is].EqualTo(New Object() {"Comedy", "Vic Sotto", "Jose Javier", "PG", 4, New Date(2020, 1, 15), New Date(2021, 6, 30), 45D}))
     End Sub
 
     <Test>
@@ -81,7 +81,7 @@ Public Class InventoryTests
     End Function
 
     <Test>
-    Public Sub UpdateStockCopiesTheClickedRowAndAddsTheQuantity()
+    Public Sub UpdateStockCopiesTheClickedRowAndSavesWhatTheFormShows()
         Dim id = AddMovie("Movie", 50)
         Dim f = OpenUpdateStock()
         Dim item = f.ListView1.Items.Cast(Of ListViewItem).Single(Function(i) i.Text = id.ToString())
@@ -90,10 +90,11 @@ Public Class InventoryTests
         Click(f.ListView1)
         Dim boxes As Control() = {f.txtID, f.txtTITLE, f.cmbGENRE, f.txtACTORS, f.txtDIRECTOR, f.cmbRATING, f.txtQUANTITY}
         Assert.That(boxes.Select(Function(b) b.Text), [Is].EqualTo({id.ToString(), tag & "Movie", "Comedy", "Vic Sotto", "Jose Javier", "PG", "5"}))
-        Assert.That(Val(f.txtPrice.Text), [Is].EqualTo(50))
+        Assert.That({Val(f.txtPrice.Text), f.dtpEXPIRATION.Value, f.dtpRELEASED.Value}, [Is].EqualTo({50, New Date(2021, 6, 30), New Date(2020, 1, 15)}))
         f.txtTITLE.Text = tag & "Renamed"
+        f.cmbRATING.SelectedItem = "R-13"
         Assert.That(Answer(Sub() Click(f.btnSAVE)), [Is].EqualTo({"Record has been saved!"}))
-        Assert.That(Rows("SELECT movie_title, qty FROM inventory WHERE movie_id = @0", id).Single(), [Is].EqualTo(New Object() {tag & "Renamed", 10}))
+        Assert.That(Rows("SELECT movie_title, movie_rate, qty, Date_expired, Date_Released FROM inventory WHERE movie_id = @0", id).Single(), [Is].EqualTo(New Object() {tag & "Renamed", "R-13", 5, New Date(2021, 6, 30), New Date(2020, 1, 15)}))
     End Sub
 
     <Test>
@@ -122,6 +123,8 @@ Public Class InventoryTests
         Rows("INSERT INTO rental_records(Transaction, Title, Details, Price, Quantity) VALUES(@0, 'Earlier', '', 30, 1), (@1, 'Other', '', 10, 1)", tag, tag & "x")
         Forms.frmCLIENTMAIN.Show()
         Click(Forms.frmCLIENTMAIN.btnRENT)
+        Assert.That(Rent(id, "Movie", "", "2"), [Is].EqualTo({"Unable to save record!"}))
+        Assert.That(Rows("SELECT qty FROM inventory WHERE movie_id = @0", id).Single()(0), [Is].EqualTo(5))
         Assert.That(Rent(id, "Movie", "100", "2"), [Is].EqualTo({"Movie Insert to Data With the Transaction Number " & tag}))
         Assert.That(Rows("SELECT Title, Details, Price, Quantity FROM rental_records WHERE Transaction = @0 AND Title = 'Movie'", tag).Single(), [Is].EqualTo(New Object() {"Movie", "3 days", 100D, 2}))
         Assert.That(Rows("SELECT qty FROM inventory WHERE movie_id = @0", id).Single()(0), [Is].EqualTo(3))
@@ -141,6 +144,8 @@ Public Class InventoryTests
         Rent(AddMovie("Two", 30), "Two", "30", "1")
         Click(Forms.frmRENTAL.btnPAY)
         Dim f = Forms.frmPAY
+        f.txtCash.Text = "1,000"
+        Assert.That(Answer(Sub() Click(f.btnPAY)), [Is].EqualTo({"Unable to save record!"}))
         f.txtCash.Text = "100"
         Click(f.btnPAY)
         Assert.That({f.lblName.Text, f.lblTransNo.Text, f.lblChange.Text}, [Is].EqualTo({tag, tag, "20"}))
