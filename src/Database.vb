@@ -1,12 +1,12 @@
 Imports System.Data
 Imports MySql.Data.MySqlClient
 
-Module fuckerDB
-    Private ConnectionStringer As String = "server=localhost; port=3306; user id=root; password=; database=rental_system;"
-    Public dbConnection As New MySqlConnection(ConnectionStringer)
+Module Database
+    Private ConnectionString As String = "server=localhost; port=3306; user id=root; password=; database=rental_system;"
+    Public dbConnection As New MySqlConnection(ConnectionString)
 
     Public DataReader As MySqlDataReader
-    Public Commander As MySqlCommand
+    Public dbCommand As MySqlCommand
 
     Public Sub OpenConnection()
         If dbConnection.State = ConnectionState.Open Then
