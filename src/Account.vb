@@ -17,7 +17,7 @@ Module Account
 
     Public Sub SignUp(SignUpdate As String)
         If frmSIGNUP.txtFname.Text = "" Or frmSIGNUP.txtLname.Text = "" Or frmSIGNUP.txtUser.Text = "" Or frmSIGNUP.txtPass.Text = "" Or frmSIGNUP.txtEmail.Text = "" Or frmSIGNUP.txtAddress.Text = "" Or frmSIGNUP.msktxtNumber.Text = "" Or frmSIGNUP.txtCity.Text = "" Then
-            MsgBox("Please complete the fields!", 48 + 0, "System Message")
+            MsgBox("Please complete the fields!", MsgBoxStyle.Exclamation, "System Message")
             Exit Sub
         End If
         Dim con As New MySqlConnection("Server = localhost; User Id = root; Password =; Database = rental_system")
@@ -38,11 +38,11 @@ Module Account
             cmd.Parameters.AddWithValue("@contact_number", frmSIGNUP.msktxtNumber.Text)
             cmd.Parameters.AddWithValue("@city", frmSIGNUP.txtCity.Text)
             cmd.ExecuteNonQuery()
-            MsgBox("Record has been saved!", 64 + 0, "System Message")
+            MsgBox("Record has been saved!", MsgBoxStyle.Information, "System Message")
             con.Close()
 
         Catch ex As Exception
-            MsgBox("Unable to save record!", 16 + 0, "System Message")
+            MsgBox("Unable to save record!", MsgBoxStyle.Critical, "System Message")
             con.Close()
 
         End Try
