@@ -5,7 +5,7 @@ Imports MySql.Data.MySqlClient
 Module Account
     Dim conn As New MySqlConnection
 
-    Private var_con As String = "Server=127.0.0.1;Port=3306;Database=rental_system;Uid=root; Pwd=;"
+    Private loginConnectionString As String = "Server=127.0.0.1;Port=3306;Database=rental_system;Uid=root; Pwd=;"
     '**********Sign Up************'
     Public con As New MySqlConnection("server=localhost;user id=root; password=; database=rental_system")
     Public cmd As New MySqlCommand
@@ -65,13 +65,13 @@ Module Account
     End Sub
     '************Log IN***************************'
 
-    Public Sub LoginUps(ByVal LoginUser As String)
+    Public Sub LogCustomer(ByVal LoginUser As String)
         Try
-            conn = New MySqlConnection(var_con)
+            conn = New MySqlConnection(loginConnectionString)
             conn.Open()
             sql = "select * from customer_acc where Username = @username And Password = @password;"
             conn.Close()
-            conn = New MySqlConnection(var_con)
+            conn = New MySqlConnection(loginConnectionString)
             conn.Open()
             cmd = New MySqlCommand(sql, conn)
             cmd.Parameters.AddWithValue("@username", frmLOGIN.txtUser.Text)
@@ -99,11 +99,11 @@ Module Account
 
     Public Sub chck(checkbox As String)
         Try
-            conn = New MySqlConnection(var_con)
+            conn = New MySqlConnection(loginConnectionString)
             conn.Open()
             Dim inputPassword = "select firstname  from customer_acc;"
 
-            conn = New MySqlConnection(var_con)
+            conn = New MySqlConnection(loginConnectionString)
             conn.Open()
             If frmLOGIN.txtUser.Text = inputPassword Then
             End If
@@ -116,11 +116,11 @@ Module Account
     '**********LOG IN ADMIN*****************************'
     Public Sub LogAdmin(ByVal LoginAdministrator As String)
         Try
-            conn = New MySqlConnection(var_con)
+            conn = New MySqlConnection(loginConnectionString)
             conn.Open()
             sql = "select * from admin_acc where Username = @username And Password = @password;"
             conn.Close()
-            conn = New MySqlConnection(var_con)
+            conn = New MySqlConnection(loginConnectionString)
             conn.Open()
             cmd = New MySqlCommand(sql, conn)
             cmd.Parameters.AddWithValue("@username", frmADMIN.txtUser.Text)
