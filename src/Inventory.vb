@@ -65,7 +65,7 @@ Module Inventory
     End Sub
 
 
-    Public Sub Add_stock(ByVal Inventorylist_1 As String)
+    Public Sub Add_stock(ByVal Inventorylist As String)
 
         ' Any empty field stops the save before a connection is opened.
         If frmADDSTOCK.txtTITLE.Text = "" Or frmADDSTOCK.cmbGENRE.Text = "" Or frmADDSTOCK.txtACTORS.Text = "" Or frmADDSTOCK.txtDIRECTOR.Text = "" Or frmADDSTOCK.cmbRATING.Text = "" Or frmADDSTOCK.txtQUANTITY.Text = "" Or frmADDSTOCK.DateTimePicker1.Text = "" Or frmADDSTOCK.DateTimePicker2.Text = "" Or frmADDSTOCK.txtPrice.Text = "" Then
@@ -107,7 +107,7 @@ Module Inventory
         End Try
     End Sub
 
-    Public Sub InventList_3(ByVal Inventorylist_3 As String)
+    Public Sub AddStockList(ByVal Inventorylist As String)
         Try
             conn = New MySqlConnection
             conn.ConnectionString = "server=localhost; userid=root; password=; database=rental_system;Convert Zero Datetime=True; Allow Zero Datetime = True;"
@@ -155,7 +155,7 @@ Module Inventory
         frmUPDATESTOCK.txtDIRECTOR.Text = frmUPDATESTOCK.ListView1.SelectedItems.Item(0).SubItems(4).Text
         frmUPDATESTOCK.cmbRATING.Text = frmUPDATESTOCK.ListView1.SelectedItems.Item(0).SubItems(5).Text
         frmUPDATESTOCK.txtQUANTITY.Text = frmUPDATESTOCK.ListView1.SelectedItems.Item(0).SubItems(6).Text
-        ' In the SELECT order of InventList_1, 7 and 8 are the expiry and release dates (shown in
+        ' In the SELECT order of UpdateStockList, 7 and 8 are the expiry and release dates (shown in
         ' the invariant culture's short date form) and 9 is Price.
         frmUPDATESTOCK.dtpEXPIRATION.Value = Date.Parse(frmUPDATESTOCK.ListView1.SelectedItems.Item(0).SubItems(7).Text, Globalization.CultureInfo.InvariantCulture)
         frmUPDATESTOCK.dtpRELEASED.Value = Date.Parse(frmUPDATESTOCK.ListView1.SelectedItems.Item(0).SubItems(8).Text, Globalization.CultureInfo.InvariantCulture)
@@ -204,7 +204,7 @@ Module Inventory
             Exit Sub
         End Try
     End Sub
-    Public Sub InventList_1(ByVal Inventorylist As String)
+    Public Sub UpdateStockList(ByVal Inventorylist As String)
         Try
             conn = New MySqlConnection
             conn.ConnectionString = "server=localhost; userid=root; password=; database=rental_system;Allow Zero Datetime=True;"
@@ -244,7 +244,7 @@ Module Inventory
     ''' Records one rental line, then takes its quantity off the stock. The two statements run
     ''' separately; a failed insert shows its message and leaves the stock as it is.
     ''' </summary>
-    Public Sub less_records(ByVal Inventorylist_1 As String)
+    Public Sub less_records(ByVal Inventorylist As String)
         Dim conn = New MySqlConnection("Server = localhost; User Id = root; Password =; Database = rental_system; Convert Zero Datetime = True; Allow Zero Datetime = True;")
         conn.Open()
         Try
@@ -322,7 +322,7 @@ Module Inventory
             cmd.Dispose()
         End Try
     End Sub
-    Public Sub transaction_list(ByVal Inventorylist_1 As String)
+    Public Sub save_transaction(ByVal Inventorylist As String)
         Dim conn = New MySqlConnection("Server = localhost; User Id = root; Password =; Database = rental_system; Convert Zero Datetime = True; Allow Zero Datetime = True;")
         conn.Open()
         Try
@@ -416,7 +416,7 @@ Module Inventory
     End Sub
 
     'DELETE USER
-    Public Sub delete(ByVal Inventorylist_1 As String)
+    Public Sub delete(ByVal Inventorylist As String)
         Dim conn = New MySqlConnection("Server = localhost; User Id = root; Password =; Database = rental_system; Convert Zero Datetime = True; Allow Zero Datetime = True;")
         conn.Open()
 

@@ -5,7 +5,7 @@ Public Class frmADDSTOCK
     Public strAddStock As String = ""
     Private Sub frmADDSTOCK_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ListView1.Hide()
-        Call InventList_3(strAddStock)
+        Call AddStockList(strAddStock)
         ' The ID box is also disabled in the designer, so staff never edit it.
         txtID.Visible = False
         lblID.Visible = False

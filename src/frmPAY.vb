@@ -15,6 +15,6 @@ Public Class frmPAY
             total += Val(itm.SubItems(4).Text)
         Next
         lblChange.Text = (Val(txtCash.Text) - total).ToString()
-        Call transaction_list(strPay)
+        Call save_transaction(strPay)
     End Sub
 End Class

@@ -5,8 +5,8 @@ Public Class frmTRANSACTIONLIST
     ''' </summary>
     Public transaction As String = ""
 
-    Private Sub loadlols()
-        Inventory.transaction_list(transaction)
+    Private Sub SaveTransaction()
+        Inventory.save_transaction(transaction)
     End Sub
 
     Private Sub frmTRANSACTIONLIST_Load(sender As Object, e As EventArgs) Handles MyBase.Load

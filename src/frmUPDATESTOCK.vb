@@ -22,7 +22,7 @@ Public Class frmUPDATESTOCK
     End Sub
 
     Private Sub frmUPDATESTOCK_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        InventList_1(strUpStock)
+        UpdateStockList(strUpStock)
 
     End Sub
 
