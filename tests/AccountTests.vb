@@ -1,4 +1,4 @@
-''' <summary>Jobs 2 to 8: customers sign up and log in, the administrator logs in and keeps the customer list.</summary>
+''' <summary>Customers sign up and log in, the administrator logs in and keeps the customer list.</summary>
 Public Class AccountTests
     Inherits WindowTest
 

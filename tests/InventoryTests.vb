@@ -1,4 +1,4 @@
-''' <summary>Jobs 9 to 14: the stock, rentals and payments.</summary>
+''' <summary>The stock, rentals and payments.</summary>
 Public Class InventoryTests
     Inherits WindowTest
 
