@@ -101,11 +101,11 @@ Module Account
         Try
             conn = New MySqlConnection(loginConnectionString)
             conn.Open()
-            Dim inputPassword = "select firstname  from customer_acc;"
+            Dim firstNameQuery = "select firstname  from customer_acc;"
 
             conn = New MySqlConnection(loginConnectionString)
             conn.Open()
-            If frmLOGIN.txtUser.Text = inputPassword Then
+            If frmLOGIN.txtUser.Text = firstNameQuery Then
             End If
         Catch ex As Exception
             MsgBox("error", vbOKOnly)
